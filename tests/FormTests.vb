@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>The jobs of the main window, each run as a user runs it: the form shown, its controls used.</summary>
