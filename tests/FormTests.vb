@@ -22,20 +22,20 @@ Public Class FormTests
 
     <Fact>
     Public Sub StartsWithForm1AsMainWindowAndEndsWhenItCloses()
+        Dim earlier = Application.OpenForms.Cast(Of Form)().ToList()
         Dim main As Form = Nothing
-        Dim closeMain As EventHandler =
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick,
             Sub()
-                If main Is Nothing AndAlso Application.OpenForms.Count > 0 Then
-                    main = Application.OpenForms(0)
+                main = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) Not earlier.Contains(open))
+                If main IsNot Nothing Then
+                    closer.Stop()
                     main.Close()
                 End If
             End Sub
-        AddHandler Application.Idle, closeMain
-        Try
-            URBC.My.MyApplication.Main(New String() {})
-        Finally
-            RemoveHandler Application.Idle, closeMain
-        End Try
+        closer.Start()
+        URBC.My.MyApplication.Main(New String() {})
+        closer.Dispose()
         Dim form = Assert.IsType(Of URBC.Form1)(main)
         Assert.True(form.IsDisposed)
         Dim images = {form.PictureBox1.BackgroundImage, form.Panel5.BackgroundImage, form.thirty2Red.BackgroundImage, form.Virgin.BackgroundImage, form.Gala.BackgroundImage}
