@@ -16,7 +16,7 @@ Public Class FormTests
         Return form.Panel5.Controls.OfType(Of PictureBox)().Where(Function(box) box.Visible).Select(Function(box) box.Name).OrderBy(Function(name) name, StringComparer.Ordinal).ToArray()
     End Function
 
-    Private Shared Function Items(list As ListBox) As String()
+    Friend Shared Function Items(list As ListBox) As String()
         Return list.Items.Cast(Of Object)().Select(Function(item) item.ToString()).ToArray()
     End Function
 

@@ -10,14 +10,20 @@ Public Class RuleTests
 
     Private Shared ReadOnly RedNumbers As Integer() = {1, 3, 5, 7, 9, 12, 14, 16, 18, 19, 21, 23, 25, 27, 30, 32, 34, 36}
 
-    ''' <summary>Spins the numbers in order on a new form and returns Results, checking that just their boxes show.</summary>
-    Private Shared Function Suggest(ParamArray spins As Integer()) As String()
+    ''' <summary>Spins the numbers in order on a new shown form.</summary>
+    Private Shared Function Spun(ParamArray spins As Integer()) As URBC.Form1
         Dim form = FormTests.ShownForm()
         For Each spin In spins
             form.Number.Text = spin.ToString()
             form.Calculate.PerformClick()
         Next
-        Dim results = form.Results.Items.Cast(Of String)().ToArray()
+        Return form
+    End Function
+
+    ''' <summary>Spins the numbers on a new form and returns Results, checking that just their boxes show.</summary>
+    Private Shared Function Suggest(ParamArray spins As Integer()) As String()
+        Dim form = Spun(spins)
+        Dim results = FormTests.Items(form.Results)
         Assert.Equal(results.Select(Function(text) BoxOf(text)).OrderBy(Function(name) name, StringComparer.Ordinal), FormTests.Highlights(form))
         form.Close()
         Return results
@@ -120,19 +126,15 @@ Public Class RuleTests
         Dim form = FormTests.ShownForm()
         form.Calculate.PerformClick()
         Assert.Equal("0", form.History.Items(0))
-        Assert.Equal(Suggest(0, 0), form.Results.Items.Cast(Of String)().ToArray())
+        Assert.Equal(Suggest(0, 0), FormTests.Items(form.Results))
         Assert.Equal(Suggest(0, 29), Suggest(29))
     End Sub
 
     <Fact>
     Public Sub TheNewestSpinIsComparedWithTheOneBeforeIt()
-        Dim form = FormTests.ShownForm()
-        For Each spin In {"30", "5", "17"}
-            form.Number.Text = spin
-            form.Calculate.PerformClick()
-        Next
-        Assert.Equal({"17", "5", "30"}, form.History.Items.Cast(Of String)().ToArray())
-        Assert.Equal(Suggest(5, 17), form.Results.Items.Cast(Of String)().ToArray())
+        Dim form = Spun(30, 5, 17)
+        Assert.Equal({"17", "5", "30"}, FormTests.Items(form.History))
+        Assert.Equal(Suggest(5, 17), FormTests.Items(form.Results))
         Assert.Equal("3rd 12", form.Results.Items(0))
     End Sub
 End Class
