@@ -532,7 +532,7 @@ Partial Class Form1
         'First12
         '
         Me.First12.BackColor = System.Drawing.Color.Transparent
-        Me.First12.BackgroundImage = My.Resources.oneto18
+        Me.First12.BackgroundImage = My.Resources.First12
         Me.First12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.First12.Image = My.Resources.First12
         Me.First12.Location = New System.Drawing.Point(39, 167)
@@ -584,7 +584,7 @@ Partial Class Form1
         'even
         '
         Me.even.BackColor = System.Drawing.Color.Transparent
-        Me.even.BackgroundImage = My.Resources.red
+        Me.even.BackgroundImage = My.Resources.even
         Me.even.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.even.Image = My.Resources.even
         Me.even.Location = New System.Drawing.Point(106, 195)
