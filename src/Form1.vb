@@ -13,8 +13,8 @@ Public Class Form1
     ''' The highlight step at the end reads them by that position.
     ''' </summary>
     Private Sub Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate.Click
-        Dim LastOneFirst As String
-        Dim LastTwoSecond As String
+        Dim LastOneDozen As String
+        Dim LastTwoDozen As String
         Dim LastOneRED As String
         Dim LastTwoRED As String
         Dim Blanketrowlastone As String
@@ -76,61 +76,61 @@ Public Class Form1
         Select Case LastOneEURO
             ' Dozens: 1-12 First, 13-24 Second, 25-36 Third. For example, 17 is Second.
             Case 1 To 12
-                LastOneFirst = "First"
+                LastOneDozen = "First"
             Case 13 To 24
-                LastOneFirst = "Second"
+                LastOneDozen = "Second"
             Case 25 To 36
-                LastOneFirst = "Third"
+                LastOneDozen = "Third"
             Case 0
                 ' Assigning the Integer 0 to a String stores "0", which is the value the
                 ' comparisons below test for.
-                LastOneFirst = 0
+                LastOneDozen = 0
         End Select
         Select Case LastTwoEURO
             Case 1 To 12
-                LastTwoSecond = "First"
+                LastTwoDozen = "First"
             Case 13 To 24
-                LastTwoSecond = "Second"
+                LastTwoDozen = "Second"
             Case 25 To 36
-                LastTwoSecond = "Third"
+                LastTwoDozen = "Third"
             Case 0
-                LastTwoSecond = 0
+                LastTwoDozen = 0
         End Select
 
         ' All sixteen pairs of First, Second, Third and "0" for the latest and previous spin are
         ' covered, so exactly one item is always added at index 0. A pair without a branch would
         ' leave Results one item short, and the Insert at index 1 below would then throw.
-        If LastOneFirst = "First" And LastTwoSecond = "Second" Then
+        If LastOneDozen = "First" And LastTwoDozen = "Second" Then
             Results.Items.Insert(0, "3rd 12")
-        ElseIf LastOneFirst = "First" And LastTwoSecond = "Third" Then
+        ElseIf LastOneDozen = "First" And LastTwoDozen = "Third" Then
             Results.Items.Insert(0, "2nd 12")
-        ElseIf LastOneFirst = "First" And LastTwoSecond = "First" Then
+        ElseIf LastOneDozen = "First" And LastTwoDozen = "First" Then
             Results.Items.Insert(0, "2nd 12")
-        ElseIf LastOneFirst = "First" And LastTwoSecond = "0" Then
+        ElseIf LastOneDozen = "First" And LastTwoDozen = "0" Then
             Results.Items.Insert(0, "3rd 12")
-        ElseIf LastOneFirst = "0" And LastTwoSecond = "Second" Then
+        ElseIf LastOneDozen = "0" And LastTwoDozen = "Second" Then
             Results.Items.Insert(0, "3rd 12")
-        ElseIf LastOneFirst = "0" And LastTwoSecond = "Third" Then
+        ElseIf LastOneDozen = "0" And LastTwoDozen = "Third" Then
             Results.Items.Insert(0, "2nd 12")
-        ElseIf LastOneFirst = "0" And LastTwoSecond = "First" Then
+        ElseIf LastOneDozen = "0" And LastTwoDozen = "First" Then
             Results.Items.Insert(0, "3rd 12")
-        ElseIf LastOneFirst = "0" And LastTwoSecond = "0" Then
+        ElseIf LastOneDozen = "0" And LastTwoDozen = "0" Then
             Results.Items.Insert(0, "1st 12")
-        ElseIf LastOneFirst = "Second" And LastTwoSecond = "Second" Then
+        ElseIf LastOneDozen = "Second" And LastTwoDozen = "Second" Then
             Results.Items.Insert(0, "3rd 12")
-        ElseIf LastOneFirst = "Second" And LastTwoSecond = "Third" Then
+        ElseIf LastOneDozen = "Second" And LastTwoDozen = "Third" Then
             Results.Items.Insert(0, "1st 12")
-        ElseIf LastOneFirst = "Second" And LastTwoSecond = "First" Then
+        ElseIf LastOneDozen = "Second" And LastTwoDozen = "First" Then
             Results.Items.Insert(0, "3rd 12")
-        ElseIf LastOneFirst = "Second" And LastTwoSecond = "0" Then
+        ElseIf LastOneDozen = "Second" And LastTwoDozen = "0" Then
             Results.Items.Insert(0, "1st 12")
-        ElseIf LastOneFirst = "Third" And LastTwoSecond = "Second" Then
+        ElseIf LastOneDozen = "Third" And LastTwoDozen = "Second" Then
             Results.Items.Insert(0, "1st 12")
-        ElseIf LastOneFirst = "Third" And LastTwoSecond = "Third" Then
+        ElseIf LastOneDozen = "Third" And LastTwoDozen = "Third" Then
             Results.Items.Insert(0, "1st 12")
-        ElseIf LastOneFirst = "Third" And LastTwoSecond = "First" Then
+        ElseIf LastOneDozen = "Third" And LastTwoDozen = "First" Then
             Results.Items.Insert(0, "2nd 12")
-        ElseIf LastOneFirst = "Third" And LastTwoSecond = "0" Then
+        ElseIf LastOneDozen = "Third" And LastTwoDozen = "0" Then
             Results.Items.Insert(0, "2nd 12")
         End If
 
