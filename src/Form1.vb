@@ -19,8 +19,8 @@ Public Class Form1
         Dim LastTwoRED As String
         Dim Blanketrowlastone As String
         Dim Blanketrowlasttwo As String
-        Dim LastOneEURO As Integer
-        Dim LastTwoEURO As Integer
+        Dim LastOneNumber As Integer
+        Dim LastTwoNumber As Integer
         Dim LastOneEVEN As String
         Dim LastTwoEVEN As String
         Dim Blanketrowlastone_3to1 As String
@@ -61,19 +61,19 @@ Public Class Form1
         If History.Items.Count < 2 Then
             ' The item is the text of the chosen number and is converted to Integer here, so
             ' History must hold only numeric text.
-            LastOneEURO = History.Items(0)
-            LastTwoEURO = 0
+            LastOneNumber = History.Items(0)
+            LastTwoNumber = 0
         ElseIf History.Items.Count = 2 Then
-            LastOneEURO = History.Items(0)
-            LastTwoEURO = History.Items(1)
+            LastOneNumber = History.Items(0)
+            LastTwoNumber = History.Items(1)
         ElseIf History.Items.Count > 2 Then
-            LastOneEURO = History.Items(0)
-            LastTwoEURO = History.Items(1)
+            LastOneNumber = History.Items(0)
+            LastTwoNumber = History.Items(1)
         End If
 
 
         ' DOZEN
-        Select Case LastOneEURO
+        Select Case LastOneNumber
             ' Dozens: 1-12 First, 13-24 Second, 25-36 Third. For example, 17 is Second.
             Case 1 To 12
                 LastOneDozen = "First"
@@ -86,7 +86,7 @@ Public Class Form1
                 ' comparisons below test for.
                 LastOneDozen = 0
         End Select
-        Select Case LastTwoEURO
+        Select Case LastTwoNumber
             Case 1 To 12
                 LastTwoDozen = "First"
             Case 13 To 24
@@ -135,7 +135,7 @@ Public Class Form1
         End If
 
         'RED OR BLACK
-        Select Case LastOneEURO
+        Select Case LastOneNumber
             ' Zero has neither colour nor parity, so both are set to "0".
             Case 0
                 LastOneRED = "0"
@@ -254,7 +254,7 @@ Public Class Form1
         End Select
         ' Same table for the previous spin. The two tables must stay identical, or a number would
         ' be classed differently depending on its place in History.
-        Select Case LastTwoEURO
+        Select Case LastTwoNumber
             Case 0
                 LastTwoRED = "0"
                 LastTwoEVEN = "0"
@@ -417,7 +417,7 @@ Public Class Form1
         End If
 
         ' HIGH OR LOW
-        Select Case LastOneEURO
+        Select Case LastOneNumber
             ' Zero falls into "1-18" here, so halves have no "0" case and the four branches below
             ' always add exactly one item at index 3.
             Case 0 To 18
@@ -425,7 +425,7 @@ Public Class Form1
             Case 19 To 36
                 Blanketrowlastone = "19-36"
         End Select
-        Select Case LastTwoEURO
+        Select Case LastTwoNumber
             Case 0 To 18
                 Blanketrowlasttwo = "1-18"
             Case 19 To 36
@@ -445,7 +445,7 @@ Public Class Form1
 
 
         ' 2:1
-        Select Case LastOneEURO
+        Select Case LastOneNumber
             ' Column from n mod 3: remainder 1 is Bottom, 2 is Middle and 0 is Top. For example,
             ' 22 = 7*3 + 1 gives Bottom. Top matches Top2to1, which sits at the top of Panel5 over
             ' the row that holds 3, 6, 9 and so on.
@@ -526,7 +526,7 @@ Public Class Form1
                 Blanketrowlastone_3to1 = 0
         End Select
         ' Same mapping for the previous spin. It must stay identical to the table above.
-        Select Case LastTwoEURO
+        Select Case LastTwoNumber
             Case 1
                 Blanketrowlasttwo_3to1 = "Bottom"
             Case 4
