@@ -17,14 +17,14 @@ Public Class Form1
         Dim LastTwoDozen As String
         Dim LastOneRED As String
         Dim LastTwoRED As String
-        Dim Blanketrowlastone As String
-        Dim Blanketrowlasttwo As String
+        Dim LastOneHalf As String
+        Dim LastTwoHalf As String
         Dim LastOneNumber As Integer
         Dim LastTwoNumber As Integer
         Dim LastOneEVEN As String
         Dim LastTwoEVEN As String
-        Dim Blanketrowlastone_3to1 As String
-        Dim Blanketrowlasttwo_3to1 As String
+        Dim LastOneColumn As String
+        Dim LastTwoColumn As String
 
         ' With nothing chosen the spin is taken as zero, so History and the lookups below always
         ' get a number from 0 to 36.
@@ -421,25 +421,25 @@ Public Class Form1
             ' Zero falls into "1-18" here, so halves have no "0" case and the four branches below
             ' always add exactly one item at index 3.
             Case 0 To 18
-                Blanketrowlastone = "1-18"
+                LastOneHalf = "1-18"
             Case 19 To 36
-                Blanketrowlastone = "19-36"
+                LastOneHalf = "19-36"
         End Select
         Select Case LastTwoNumber
             Case 0 To 18
-                Blanketrowlasttwo = "1-18"
+                LastTwoHalf = "1-18"
             Case 19 To 36
-                Blanketrowlasttwo = "19-36"
+                LastTwoHalf = "19-36"
         End Select
         ' The result is always the half opposite the latest spin. For example, latest 5 with
         ' previous 30 gives "19-36", and latest 0 also gives "19-36".
-        If Blanketrowlastone = "19-36" And Blanketrowlasttwo = "1-18" Then
+        If LastOneHalf = "19-36" And LastTwoHalf = "1-18" Then
             Results.Items.Insert(3, "1-18")
-        ElseIf Blanketrowlastone = "1-18" And Blanketrowlasttwo = "19-36" Then
+        ElseIf LastOneHalf = "1-18" And LastTwoHalf = "19-36" Then
             Results.Items.Insert(3, "19-36")
-        ElseIf Blanketrowlastone = "1-18" And Blanketrowlasttwo = "1-18" Then
+        ElseIf LastOneHalf = "1-18" And LastTwoHalf = "1-18" Then
             Results.Items.Insert(3, "19-36")
-        ElseIf Blanketrowlastone = "19-36" And Blanketrowlasttwo = "19-36" Then
+        ElseIf LastOneHalf = "19-36" And LastTwoHalf = "19-36" Then
             Results.Items.Insert(3, "1-18")
         End If
 
@@ -450,195 +450,195 @@ Public Class Form1
             ' 22 = 7*3 + 1 gives Bottom. Top matches Top2to1, which sits at the top of Panel5 over
             ' the row that holds 3, 6, 9 and so on.
             Case 1
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 4
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 7
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 10
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 13
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 16
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 19
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 22
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 25
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 28
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 31
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 34
-                Blanketrowlastone_3to1 = "Bottom"
+                LastOneColumn = "Bottom"
             Case 2
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 5
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 8
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 11
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 14
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 17
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 20
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 23
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 26
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 29
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 32
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 35
-                Blanketrowlastone_3to1 = "Middle"
+                LastOneColumn = "Middle"
             Case 3
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 6
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 9
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 12
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 15
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 18
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 21
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 24
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 27
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 30
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 33
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 36
-                Blanketrowlastone_3to1 = "Top"
+                LastOneColumn = "Top"
             Case 0
                 ' Stored as the text "0", the value the comparisons below test for.
-                Blanketrowlastone_3to1 = 0
+                LastOneColumn = 0
         End Select
         ' Same mapping for the previous spin. It must stay identical to the table above.
         Select Case LastTwoNumber
             Case 1
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 4
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 7
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 10
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 13
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 16
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 19
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 22
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 25
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 28
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 31
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 34
-                Blanketrowlasttwo_3to1 = "Bottom"
+                LastTwoColumn = "Bottom"
             Case 2
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 5
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 8
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 11
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 14
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 17
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 20
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 23
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 26
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 29
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 32
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 35
-                Blanketrowlasttwo_3to1 = "Middle"
+                LastTwoColumn = "Middle"
             Case 3
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 6
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 9
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 12
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 15
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 18
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 21
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 24
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 27
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 30
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 33
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 36
-                Blanketrowlasttwo_3to1 = "Top"
+                LastTwoColumn = "Top"
             Case 0
-                Blanketrowlasttwo_3to1 = 0
+                LastTwoColumn = 0
         End Select
         ' All sixteen pairs of Bottom, Middle, Top and "0" are handled, so index 4 always gets
         ' exactly one item. This is the last fixed slot the highlight step reads.
-        If Blanketrowlastone_3to1 = "Bottom" And Blanketrowlasttwo_3to1 = "Middle" Then
+        If LastOneColumn = "Bottom" And LastTwoColumn = "Middle" Then
             Results.Items.Insert(4, "Top 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Bottom" And Blanketrowlasttwo_3to1 = "Top" Then
+        ElseIf LastOneColumn = "Bottom" And LastTwoColumn = "Top" Then
             Results.Items.Insert(4, "Middle 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Bottom" And Blanketrowlasttwo_3to1 = "Bottom" Then
+        ElseIf LastOneColumn = "Bottom" And LastTwoColumn = "Bottom" Then
             Results.Items.Insert(4, "Middle 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Bottom" And Blanketrowlasttwo_3to1 = "0" Then
+        ElseIf LastOneColumn = "Bottom" And LastTwoColumn = "0" Then
             Results.Items.Insert(4, "Top 2 to 1")
 
-        ElseIf Blanketrowlastone_3to1 = "0" And Blanketrowlasttwo_3to1 = "Middle" Then
+        ElseIf LastOneColumn = "0" And LastTwoColumn = "Middle" Then
             Results.Items.Insert(4, "Top 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "0" And Blanketrowlasttwo_3to1 = "Top" Then
+        ElseIf LastOneColumn = "0" And LastTwoColumn = "Top" Then
             Results.Items.Insert(4, "Middle 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "0" And Blanketrowlasttwo_3to1 = "Bottom" Then
+        ElseIf LastOneColumn = "0" And LastTwoColumn = "Bottom" Then
             Results.Items.Insert(4, "Top 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "0" And Blanketrowlasttwo_3to1 = "0" Then
+        ElseIf LastOneColumn = "0" And LastTwoColumn = "0" Then
             Results.Items.Insert(4, "Bottom 2 to 1")
 
 
-        ElseIf Blanketrowlastone_3to1 = "Middle" And Blanketrowlasttwo_3to1 = "Middle" Then
+        ElseIf LastOneColumn = "Middle" And LastTwoColumn = "Middle" Then
             Results.Items.Insert(4, "Top 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Middle" And Blanketrowlasttwo_3to1 = "Top" Then
+        ElseIf LastOneColumn = "Middle" And LastTwoColumn = "Top" Then
             Results.Items.Insert(4, "Bottom 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Middle" And Blanketrowlasttwo_3to1 = "Bottom" Then
+        ElseIf LastOneColumn = "Middle" And LastTwoColumn = "Bottom" Then
             Results.Items.Insert(4, "Top 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Middle" And Blanketrowlasttwo_3to1 = "0" Then
+        ElseIf LastOneColumn = "Middle" And LastTwoColumn = "0" Then
             Results.Items.Insert(4, "Bottom 2 to 1")
 
-        ElseIf Blanketrowlastone_3to1 = "Top" And Blanketrowlasttwo_3to1 = "Middle" Then
+        ElseIf LastOneColumn = "Top" And LastTwoColumn = "Middle" Then
             Results.Items.Insert(4, "Bottom 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Top" And Blanketrowlasttwo_3to1 = "Top" Then
+        ElseIf LastOneColumn = "Top" And LastTwoColumn = "Top" Then
             Results.Items.Insert(4, "Bottom 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Top" And Blanketrowlasttwo_3to1 = "Bottom" Then
+        ElseIf LastOneColumn = "Top" And LastTwoColumn = "Bottom" Then
             Results.Items.Insert(4, "Middle 2 to 1")
-        ElseIf Blanketrowlastone_3to1 = "Top" And Blanketrowlasttwo_3to1 = "0" Then
+        ElseIf LastOneColumn = "Top" And LastTwoColumn = "0" Then
             Results.Items.Insert(4, "Middle 2 to 1")
 
 
