@@ -774,10 +774,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Handles the thirty2Red logo, not the red highlight box. The page opens through the shell in
-    ''' the default browser, and Label5 then shows the message.
+    ''' Opens the thirty2Red partner page through the shell in the default browser, and Label5 then
+    ''' shows the message.
     ''' </summary>
-    Private Sub Red_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thirty2Red.Click
+    Private Sub thirty2Red_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thirty2Red.Click
         System.Diagnostics.Process.Start("http://clkuk.tradedoubler.com/click?p(3686)a(AFFILIATE_ID)g(230536)")
         Label5.Text = "Now you can start winning!"
 
@@ -1033,7 +1033,7 @@ Public Class Form1
     End Sub
 #End Region
 
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bottom2to1.Click
+    Private Sub Bottom2to1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bottom2to1.Click
 
     End Sub
 
